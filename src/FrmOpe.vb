@@ -56,7 +56,9 @@ Public Class FrmOpe
                 ModifieTypeOpe(Me)
 
             Case "Quitter"
-                ' Opens a new summary form before disposing this one.
+                ' Opens a new summary form before disposing this one. The types are cleared,
+                ' so the next visit's Fill does not add them a second time.
+                DtsTypeOpe.Clear()
                 F = New FrmSommaire
                 F.Show()
                 Dispose()

@@ -300,6 +300,9 @@ Module MdlFonction
                     Return
                 End If
             Next
+            ' No title matches (the box was emptied): the connection and the table are released too.
+            Connection.Close()
+            DtsOperation.Clear()
         Catch
             MsgBox("Erreur fonction RecupNumCpte")
             Connection.Close()
@@ -462,6 +465,10 @@ Module MdlFonction
             DtsOperation.Dispose()
             Connection.Close()
             Connection.Dispose()
+            ' The lists lose their selection too, so that choosing the same account or type again
+            ' fills the form; RecupNumCpte then runs on the closed connection.
+            Feuil.CboCompte.SelectedIndex = -1
+            Feuil.CboMode.SelectedIndex = -1
         Catch
             MsgBox("Erreur fonction Ajout, il se peut que votre base ne soit plus à jour")
             DtpAjout.Dispose()
@@ -520,6 +527,10 @@ Module MdlFonction
             DtsOperation.Dispose()
             Connection.Close()
             Connection.Dispose()
+            ' The lists lose their selection too, so that choosing the same account or type again
+            ' fills the form; RecupNumCpte then runs on the closed connection.
+            Feuil.CboCompte.SelectedIndex = -1
+            Feuil.CboMode.SelectedIndex = -1
         Catch
             MsgBox("Erreur fonction Ajout, il se peut que votre base ne soit plus à jour")
             DtpAjout.Dispose()
@@ -614,6 +625,7 @@ Module MdlFonction
             Else
                 Feuil.TxtIntCpte.Text = DtsCompte.Tables("Compte").Rows(0).Item(1)
                 Feuil.TxtNumCpte.Text = DtsCompte.Tables("Compte").Rows(0).Item(0)
+                NumEnrgCompte = 0
             End If
             Connection.Close()
             Connection.Dispose()
@@ -686,9 +698,9 @@ Module MdlFonction
             Rqt = "SELECT  Numero_Compte,Intitule_Compte FROM Compte"
             DtpComptes = New OleDbDataAdapter(Rqt, Connection)
             CmdComptes = New OleDbCommandBuilder(DtpComptes)
-            ' With Modif set, the row at NumTypeCpte is deleted and a new row is added with the
-            ' form values. The change is stored as delete plus insert.
-            If DetrompeCpte.Modif Then DtsCompte.Tables("Compte").Rows(NumTypeCpte).Delete()
+            ' With Modif set, the shown row (NumEnrgCompte) is deleted and a new row is added with
+            ' the form values. The change is stored as delete plus insert.
+            If DetrompeCpte.Modif Then DtsCompte.Tables("Compte").Rows(NumEnrgCompte).Delete()
             NewCpte(0) = Feuil.TxtNumCpte.Text
             NewCpte(1) = Feuil.TxtIntCpte.Text
             DtsCompte.Tables("Compte").Rows.Add(NewCpte)
@@ -928,6 +940,7 @@ Module MdlFonction
                 NumTypeOpe = -1
             Else
                 Feuil.TxtTypeOpe.Text = DtsTypeOpe.Tables("Type_Operation").Rows(0).Item(1)
+                NumTypeOpe = 0
             End If
             Connection.Close()
             Connection.Dispose()
