@@ -97,7 +97,7 @@ Partial Class FrmEnregistrement
         '
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
         Me.BackColor = System.Drawing.Color.White
-        Me.ClientSize = New System.Drawing.Size(320, 128)
+        Me.ClientSize = New System.Drawing.Size(320, 152)
         Me.ControlBox = False
         Me.Controls.Add(Me.BtnRetour)
         Me.Controls.Add(Me.BtnEnregistrer)
