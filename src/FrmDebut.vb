@@ -20,7 +20,7 @@ Public Class FrmDebut
 
     Private Sub BtnContinuer_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnContinuer.Click
         If NbUtilisations > 25 Then
-            Application.Exit()
+            Close()
         Else
             ' Le menu s'ouvre sans ShowDialog : ses boutons portent DialogResult OK.
             Dim F As New FrmSommaire

@@ -49,6 +49,12 @@ Public MustInherit Class ToolbarItemBase
             _BeginGroup = value
         End Set
     End Property
+
+    ''' <summary>A click, by the mouse or PerformClick, raises its toolbar's ButtonClick.</summary>
+    Protected Overrides Sub OnClick(ByVal e As EventArgs)
+        MyBase.OnClick(e)
+        If TypeOf Owner Is ToolBar Then DirectCast(Owner, ToolBar).OnButtonClick(Me)
+    End Sub
 End Class
 
 Public Class ButtonItem
@@ -82,10 +88,7 @@ Public Class ToolBar
         GripStyle = ToolStripGripStyle.Hidden
     End Sub
 
-    Protected Overrides Sub OnItemClicked(ByVal e As ToolStripItemClickedEventArgs)
-        MyBase.OnItemClicked(e)
-        If TypeOf e.ClickedItem Is ToolbarItemBase Then
-            RaiseEvent ButtonClick(Me, New ToolBarItemEventArgs(DirectCast(e.ClickedItem, ToolbarItemBase)))
-        End If
+    Friend Sub OnButtonClick(ByVal Item As ToolbarItemBase)
+        RaiseEvent ButtonClick(Me, New ToolBarItemEventArgs(Item))
     End Sub
 End Class
