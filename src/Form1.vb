@@ -83,6 +83,10 @@ Public Class Form1
                     .TxtMtantOpe.Text = ""
                     .TxtNomOpe.Text = ""
                     .TxtNumCpte.Text = ""
+                    ' The lists lose their selection too, so that choosing the same account or
+                    ' type again fills the form.
+                    .CboCompte.SelectedIndex = -1
+                    .CboMode.SelectedIndex = -1
                     ' Debit is the designer default; the date and the recurring box keep their
                     ' values.
                     .RdbDebit.Checked = True

@@ -66,10 +66,13 @@ Public Class SaisieTests
     End Sub
 
     <Fact>
-    Public Sub MontantVideOuSaisieDirecteRefuses()
+    Public Sub MontantVideRefuseEffacementEtSaisieDirecteRefusee()
         Remplir("Vide", "", #3/10/2026#)
         Using Reponses As New Dialogues("OK", "OK")
             Cliquer(Ecran.TlbAjouter, "Sauver une operation")
+            Cliquer(Ecran.TlbAjouter, "Effacer une operation")
+            Assert.Equal({"", "", ""}, {Ecran.TxtNomOpe.Text, Ecran.TxtNumCpte.Text, Ecran.CboMode.Text})
+            Remplir("Vide", "", #3/10/2026#)
             GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Ecran.CboCompte, {New KeyEventArgs(Keys.B)})
             Assert.Equal({"Erreur fonction Ajout, il se peut que votre base ne soit plus à jour", "La saisie directe est interdite dans ce controle"}, Reponses.Messages)
         End Using
