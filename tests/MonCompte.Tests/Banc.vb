@@ -82,6 +82,19 @@ Friend Module Banc
     End Sub
 End Module
 
+''' <summary>A test on a fresh database, whose windows are all closed at its end.</summary>
+Public MustInherit Class SurBaseNeuve
+    Implements IDisposable
+
+    Protected Sub New()
+        NouvelleBase()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        ToutFermer()
+    End Sub
+End Class
+
 ''' <summary>
 ''' Answers each dialog that opens while it lives, from a timer, with the next answer: a button's
 ''' text for a message box, the text to type then OK where the dialog has a text box (Nothing

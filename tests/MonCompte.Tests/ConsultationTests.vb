@@ -3,16 +3,11 @@
 ''' and the transfer (FrmTransfert), as their toolbars call MdlFonction.
 ''' </summary>
 Public Class ConsultationTests
-    Implements IDisposable
+    Inherits SurBaseNeuve
 
     Public Sub New()
-        NouvelleBase()
         Compte("001", "A")
         Compte("002", "B")
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        ToutFermer()
     End Sub
 
     Private Function Montant(ByVal Numero As String) As Object

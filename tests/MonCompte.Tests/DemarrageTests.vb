@@ -2,14 +2,10 @@ Imports Microsoft.Win32
 
 ''' <summary>The start (FrmDebut, Bloque) and the registration screen (FrmEnregistrement, Enregistre).</summary>
 Public Class DemarrageTests
-    Implements IDisposable
+    Inherits SurBaseNeuve
 
     Public Sub New()
         Registry.CurrentUser.DeleteSubKeyTree("FM", False)
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        ToutFermer()
     End Sub
 
     Private Function Compteur() As Object

@@ -1,14 +1,6 @@
 ''' <summary>The menu (FrmSommaire): each button opens its screen as a dialog.</summary>
 Public Class MenuTests
-    Implements IDisposable
-
-    Public Sub New()
-        NouvelleBase()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        ToutFermer()
-    End Sub
+    Inherits SurBaseNeuve
 
     <Fact>
     Public Sub ChaqueBoutonOuvreSonEcran()

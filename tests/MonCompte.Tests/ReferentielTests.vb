@@ -1,14 +1,6 @@
 ''' <summary>The payment types (FrmOpe) and the accounts (FrmCompte), as their toolbars call MdlFonction.</summary>
 Public Class ReferentielTests
-    Implements IDisposable
-
-    Public Sub New()
-        NouvelleBase()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        ToutFermer()
-    End Sub
+    Inherits SurBaseNeuve
 
     Private Function Colonne(ByVal Sql As String) As String()
         Return Lire(Sql).Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))).ToArray

@@ -1,18 +1,13 @@
 ''' <summary>Entering operations (Form1, FrmNbFois), as the toolbar calls Ajout.</summary>
 Public Class SaisieTests
-    Implements IDisposable
+    Inherits SurBaseNeuve
 
     Private ReadOnly Ecran As New Form1
 
     Public Sub New()
-        NouvelleBase()
         Compte("001", "A")
         Ecrire("INSERT INTO Type_Operation VALUES (1, 'Cheque')")
         Ecran.Show()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        ToutFermer()
     End Sub
 
     Private Sub Remplir(ByVal Intitule As String, ByVal Montant As String, ByVal Jour As Date)
