@@ -10,9 +10,8 @@ End Enum
 
 Public Class BlendFill
 
-    Public ReadOnly Property Style As BlendStyle
-    Public ReadOnly Property StartColor As Color
-    Public ReadOnly Property FinishColor As Color
+    Private ReadOnly Style As BlendStyle
+    Private ReadOnly StartColor, FinishColor As Color
 
     Public Sub New(ByVal Style As BlendStyle, ByVal StartColor As Color, ByVal FinishColor As Color)
         Me.Style = Style

@@ -35,13 +35,6 @@ Public Class TaskPane
             End Using
         Next
     End Sub
-
-    Protected Overrides Sub OnControlAdded(ByVal e As ControlEventArgs)
-        MyBase.OnControlAdded(e)
-        ' A caption follows its frame's position and text.
-        AddHandler e.Control.LocationChanged, Sub() Invalidate()
-        AddHandler e.Control.TextChanged, Sub() Invalidate()
-    End Sub
 End Class
 
 ''' <summary>A group of controls under a caption.</summary>
