@@ -93,6 +93,8 @@ Public Class FrmSommaire
         ' The help file must sit beside the executable; the shell opens it with its associated
         ' viewer.
         Test = System.Diagnostics.Process.Start(Application.StartupPath & "\Mon Compte.chm")
+        ' Only the process object is released; the viewer stays open.
+        Test?.Dispose()
 
     End Sub
 

@@ -52,7 +52,7 @@ Module MdlFonction
             Connection.Dispose()
             ' The old device copy is deleted before the new one is written.
             PDA.DeleteDeviceFile("\My Documents\Comptes.cdb")
-            Call DESKTOPTODEVICE("C:\Documents and Settings\Comptes.mdb", "", False, -1, "\My Documents\Comptes.cdb")
+            Call DESKTOPTODEVICE(Chaine, "", False, -1, "\My Documents\Comptes.cdb")
         Catch
             MsgBox("Erreur fonction BasePda")
         End Try
@@ -84,7 +84,7 @@ Module MdlFonction
             MsgBox("Erreur fonction RecupComptes")
             Connection.Close()
             Connection.Dispose()
-            DtpComptes.Dispose()
+            DtpComptes?.Dispose()
             DtsOperation.Clear()
             DtsOperation.Dispose()
         End Try
@@ -115,7 +115,7 @@ Module MdlFonction
             MsgBox("Erreur fonction RecupComptes")
             Connection.Close()
             Connection.Dispose()
-            DtpComptes.Dispose()
+            DtpComptes?.Dispose()
             DtsOperation.Clear()
             DtsOperation.Dispose()
         End Try
@@ -145,7 +145,7 @@ Module MdlFonction
             MsgBox("Erreur fonction RecupComptes")
             Connection.Close()
             Connection.Dispose()
-            DtpComptes.Dispose()
+            DtpComptes?.Dispose()
             DtsOperation.Clear()
             DtsOperation.Dispose()
         End Try
@@ -174,7 +174,7 @@ Module MdlFonction
             MsgBox("Erreur fonction RecupComptes")
             Connection.Close()
             Connection.Dispose()
-            DtpComptes.Dispose()
+            DtpComptes?.Dispose()
             DtsOperation.Clear()
             DtsOperation.Dispose()
         End Try
@@ -206,7 +206,7 @@ Module MdlFonction
             MsgBox("Erreur fonction RecupComptes")
             Connection.Close()
             Connection.Dispose()
-            DtpComptes.Dispose()
+            DtpComptes?.Dispose()
             DtsOperation.Clear()
             DtsOperation.Dispose()
         End Try
@@ -235,7 +235,7 @@ Module MdlFonction
             Connection.Dispose()
         Catch
             MsgBox("Erreur fonction RecuptypeOpe")
-            DtpType.Dispose()
+            DtpType?.Dispose()
             DtsOperation.Clear()
             DtsOperation.Dispose()
             Connection.Close()
@@ -266,7 +266,7 @@ Module MdlFonction
             Connection.Dispose()
         Catch
             MsgBox("Erreur fonction RecuptypeOpe")
-            DtpType.Dispose()
+            DtpType?.Dispose()
             DtsOperation.Clear()
             DtsOperation.Dispose()
             Connection.Close()
@@ -307,7 +307,7 @@ Module MdlFonction
             MsgBox("Erreur fonction RecupNumCpte")
             Connection.Close()
             Connection.Dispose()
-            DtpNumCpte.Dispose()
+            DtpNumCpte?.Dispose()
             DtsOperation.Clear()
             DtsOperation.Dispose()
         End Try
@@ -471,7 +471,7 @@ Module MdlFonction
             Feuil.CboMode.SelectedIndex = -1
         Catch
             MsgBox("Erreur fonction Ajout, il se peut que votre base ne soit plus à jour")
-            DtpAjout.Dispose()
+            DtpAjout?.Dispose()
             DtsOperation.Clear()
             DtsOperation.Dispose()
             Connection.Close()
@@ -533,7 +533,7 @@ Module MdlFonction
             Feuil.CboMode.SelectedIndex = -1
         Catch
             MsgBox("Erreur fonction Ajout, il se peut que votre base ne soit plus à jour")
-            DtpAjout.Dispose()
+            DtpAjout?.Dispose()
             DtsOperation.Clear()
             DtsOperation.Dispose()
             Connection.Close()
@@ -593,7 +593,7 @@ Module MdlFonction
             Connection.Dispose()
         Catch
             MsgBox("Erreur fonction Ajout, il se peut que votre base ne soit plus à jour")
-            DtpAjout.Dispose()
+            DtpAjout?.Dispose()
             DtsOperation.Clear()
             DtsOperation.Dispose()
             Connection.Close()
@@ -634,7 +634,7 @@ Module MdlFonction
             MsgBox("Erreur sur la fonction ConnectCompte")
             Connection.Close()
             Connection.Dispose()
-            DtpComptes.Dispose()
+            DtpComptes?.Dispose()
         End Try
     End Sub
 
@@ -717,10 +717,10 @@ Module MdlFonction
             DetrompeCpte.Modif = False
         Catch
             MsgBox("Erreur fonction ModifieCompte, il se peut que votre base ne soit plus à jour")
-            CmdComptes.Dispose()
+            CmdComptes?.Dispose()
             Connection.Close()
             Connection.Dispose()
-            DtpComptes.Dispose()
+            DtpComptes?.Dispose()
         End Try
 
     End Function
@@ -761,10 +761,10 @@ Module MdlFonction
             DtpComptes.Dispose()
         Catch
             MsgBox("Erreur fonction SupprimeCompte, il se peut que votre base ne soit plus à jour")
-            CmdComptes.Dispose()
+            CmdComptes?.Dispose()
             Connection.Close()
             Connection.Dispose()
-            DtpComptes.Dispose()
+            DtpComptes?.Dispose()
         End Try
 
     End Sub
@@ -790,9 +790,9 @@ Module MdlFonction
             SoldeDep(3) = CStr(Today)
             SoldeDep(5) = "Autre"
             SoldeDep(4) = Solde
-            ' The opening-balance key is "so", then the date text and the amount. An answer of 250
-            ' gives "so" + today's short date + "250".
-            SoldeDep(0) = Trim(Left(SoldeDep(1), 2)) & Trim(SoldeDep(3)) & Trim(SoldeDep(4))
+            ' The opening-balance key is "so", then the account title, the date text and the
+            ' amount. An answer of 250 for "A" gives "soA" + today's short date + "250".
+            SoldeDep(0) = Trim(Left(SoldeDep(1), 2)) & Trim(SoldeDep(2)) & Trim(SoldeDep(3)) & Trim(SoldeDep(4))
             DtsOperation.Tables("Operation").Rows.Add(SoldeDep)
             DtpRequest.Update(DtsOperation, "Operation")
             CmdRequest.Dispose()
@@ -803,10 +803,10 @@ Module MdlFonction
             DtsOperation.Dispose()
         Catch
             MsgBox("Erreur fonction InitialiseCpte, il se peut que votre base ne soit plus à jour")
-            CmdRequest.Dispose()
+            CmdRequest?.Dispose()
             Connection.Close()
             Connection.Dispose()
-            DtpRequest.Dispose()
+            DtpRequest?.Dispose()
             DtsOperation.Clear()
             DtsOperation.Dispose()
         End Try
@@ -880,10 +880,10 @@ Module MdlFonction
             DtpRequest.Dispose()
         Catch
             MsgBox("Erreur dans la fonction SupprimeTypeOpe, il se peut que votre base ne soit plus à jour")
-            CmdRequest.Dispose()
+            CmdRequest?.Dispose()
             Connection.Close()
             Connection.Dispose()
-            DtpRequest.Dispose()
+            DtpRequest?.Dispose()
         End Try
     End Sub
     ''' <summary>
@@ -915,10 +915,10 @@ Module MdlFonction
             DetrompeTypeOpe.Modif = False
         Catch
             MsgBox("Erreur dans la fonction ModifieTypeOpe, il se peut que votre base ne soit plus à jour")
-            CmdRequest.Dispose()
+            CmdRequest?.Dispose()
             Connection.Close()
             Connection.Dispose()
-            DtpRequest.Dispose()
+            DtpRequest?.Dispose()
         End Try
     End Function
     ''' <summary>
@@ -949,7 +949,7 @@ Module MdlFonction
             MsgBox("Erreur dans la fonction ConnectTypeOpe")
             Connection.Close()
             Connection.Dispose()
-            DtpType.Dispose()
+            DtpType?.Dispose()
         End Try
     End Sub
 
@@ -1014,7 +1014,7 @@ Module MdlFonction
             Connection.Dispose()
         Catch
             MsgBox("Erreur function AfficheRelevé")
-            DtpReleve.Dispose()
+            DtpReleve?.Dispose()
             DtsOperation.Clear()
             DtsOperation.Dispose()
             Connection.Close()
@@ -1063,7 +1063,9 @@ Module MdlFonction
             DtpArchivage.Fill(DtsOperation, "Operation")
             ' The archived total is added to the first "solde" row of the account. That row comes
             ' from InitialiseCpte when the account is created. Lines of 100 and -30 raise it by
-            ' 70.
+            ' 70. An account without that row (renamed, or its row deleted) gets one, dated at the
+            ' start of the statement, so the lines already deleted above are not lost.
+            If DtsOperation.Tables("Operation").Rows.Count = 0 Then DtsOperation.Tables("Operation").Rows.Add("so" & Feuil.CboCpteReleve.Text & Feuil.DtpDebRel.Value.ToShortDateString, "solde", Feuil.CboCpteReleve.Text, Feuil.DtpDebRel.Value.Date, 0, "Autre")
             DtsOperation.Tables("Operation").Rows(0).Item("Montant_Ope") += CumulArch
             CmdArchivage = New OleDbCommandBuilder(DtpArchivage)
             DtpArchivage.Update(DtsOperation, "Operation")
@@ -1076,9 +1078,9 @@ Module MdlFonction
             AfficheReleve(Feuil)
         Catch
             MsgBox("Erreur dans la fonction archive, il se peut que votre base ne soit plus à jour")
-            DtpArchivage.Dispose()
+            DtpArchivage?.Dispose()
             DtsOperation.Clear()
-            CmdArchivage.Dispose()
+            CmdArchivage?.Dispose()
             DtsOperation.Dispose()
             Connection.Close()
             Connection.Dispose()
@@ -1116,7 +1118,7 @@ Module MdlFonction
             Connection.Dispose()
         Catch
             MsgBox("Erreur dans la fonction Solde")
-            DtpSolde.Dispose()
+            DtpSolde?.Dispose()
             DtsOperation.Clear()
             DtsOperation.Dispose()
             Connection.Close()
@@ -1178,7 +1180,7 @@ Module MdlFonction
             End If
         Catch
             MsgBox("Erreur dans la fonction Solde")
-            DtpSolde.Dispose()
+            DtpSolde?.Dispose()
             DtsOperation.Clear()
             DtsOperation.Dispose()
             Connection.Close()
@@ -1241,7 +1243,7 @@ Module MdlFonction
             Connection.Dispose()
         Catch
             MsgBox("Erreur dans la fonction Solde")
-            DtpSolde.Dispose()
+            DtpSolde?.Dispose()
             DtsOperation.Clear()
             DtsOperation.Dispose()
             Connection.Close()
@@ -1296,7 +1298,7 @@ Module MdlFonction
             MsgBox("Erreur sur la fonction ConnectOpe")
             Connection.Close()
             Connection.Dispose()
-            DtpComptes.Dispose()
+            DtpComptes?.Dispose()
         End Try
     End Sub
 
@@ -1397,10 +1399,10 @@ Module MdlFonction
             DetrompeTypeOpe.Modif = False
         Catch
             MsgBox("Erreur fonction ModifieCompte, il se peut que votre base ne soit plus à jour")
-            CmdComptes.Dispose()
+            CmdComptes?.Dispose()
             Connection.Close()
             Connection.Dispose()
-            DtpComptes.Dispose()
+            DtpComptes?.Dispose()
         End Try
 
     End Function
@@ -1451,10 +1453,10 @@ Module MdlFonction
             DtpComptes.Dispose()
         Catch
             MsgBox("Erreur fonction SupprimeCompte, il se peut que votre base ne soit plus à jour")
-            CmdComptes.Dispose()
+            CmdComptes?.Dispose()
             Connection.Close()
             Connection.Dispose()
-            DtpComptes.Dispose()
+            DtpComptes?.Dispose()
         End Try
 
     End Sub

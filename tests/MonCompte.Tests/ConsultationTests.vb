@@ -92,6 +92,17 @@ Public Class ConsultationTests
         Assert.Null(Montant("3"))
         Assert.Equal({"Fin " & FormatNumber(-5, 2)}, Lignes(Ecran))
         Assert.Equal(Fin, Ecran.LblSoldeFin.Text)
+
+        ' Without its "solde" row, the account gets one dated at the start of the statement.
+        Ecrire("DELETE FROM Operation WHERE Numero_Ope = 's'")
+        Ecran.LstReleve.Items(0).Checked = True
+        Using Reponses As New Dialogues()
+            Cliquer(Ecran.TlbReleve, "Archiver")
+            Assert.Empty(Reponses.Messages)
+        End Using
+        Dim Solde As DataRow = Lire("SELECT Montant_Ope, Date_Ope FROM Operation WHERE Intitule_Ope = 'solde'").Rows(0)
+        Assert.Equal({-5.0, #3/1/2026#}, {CDbl(Solde(0)), CDate(Solde(1))})
+        Assert.Equal("Solde du compte A = " & FormatNumber(-55, 2) & " au 31/03/2026", Ecran.LblSoldeFin.Text)
     End Sub
 
     <Fact>

@@ -41,7 +41,7 @@ Public Class ReferentielTests
     Public Sub ComptesCreesAvecSoldeRenommesSupprimesSurDeuxVisites()
         Dim Ecran As New FrmCompte
         Ecran.Show()
-        Using Reponses As New Dialogues("250", "", "10")
+        Using Reponses As New Dialogues("250", "", "250")
             For Each Nouveau As String() In {New String() {"A1", "A"}, New String() {"B1", "B"}}
                 Cliquer(Ecran.TlbCompte, "Créer un nouveau compte")
                 Taper(Ecran.TxtNumCpte, Nouveau(0))
@@ -65,7 +65,9 @@ Public Class ReferentielTests
             Taper(Ecran.TxtNumCpte, "C1")
             Taper(Ecran.TxtIntCpte, "C")
             Cliquer(Ecran.TlbCompte, "Sauver les modifications")
+            ' Same day, same opening balance as A: C still gets its own "solde" row.
             Assert.Equal(3, Reponses.Messages.Count)
+            Assert.Equal(250.0, CDbl(Lire("SELECT Montant_Ope FROM Operation WHERE Numero_Compte = 'C'").Rows(0)(0)))
         End Using
         Cliquer(Ecran.TlbCompte, "Quitter")
 
@@ -75,5 +77,21 @@ Public Class ReferentielTests
         Assert.Equal("B bis", Retour.TxtIntCpte.Text)
         Cliquer(Retour.TlbCompte, "Supprimer un compte")
         Assert.Equal({"C"}, Colonne("SELECT Intitule_Compte FROM Compte"))
+    End Sub
+
+    <Fact>
+    Public Sub ErreursDeBaseSignaleesSansArreterLeProgramme()
+        Using Reponses As New Dialogues("OK", "OK")
+            ' Nothing to delete on an empty screen.
+            Dim Types As New FrmOpe
+            Types.Show()
+            Cliquer(Types.TlbOpe, "Supprimer")
+            ' A database that can no longer be opened.
+            Dim Ecran As New FrmSolde
+            Ecran.Show()
+            Chaine = IO.Path.Combine(Chaine & ".absent", "Comptes.mdb")
+            Cliquer(Ecran.TlbSolde, "Calculer le solde")
+            Assert.Equal({"Erreur dans la fonction SupprimeTypeOpe, il se peut que votre base ne soit plus à jour", "Erreur dans la fonction Solde"}, Reponses.Messages)
+        End Using
     End Sub
 End Class
