@@ -7,15 +7,15 @@ Public Class FrmSolde
 
     Private Sub TlbSolde_ButtonClick(ByVal sender As Object, ByVal e As TD.SandBar.ToolBarItemEventArgs) Handles TlbSolde.ButtonClick
 
-        Dim FrmDeb As FrmSommaire
+        Dim FrmSom As FrmSommaire
         ' Buttons are matched by tooltip text; editing a ToolTipText in the designer silently
         ' disables that button.
         Select Case e.Item.ToolTipText
             Case "Calculer le solde"
                 Call Solde(Me)
             Case "Quitter"
-                FrmDeb = New FrmSommaire
-                FrmDeb.Show()
+                FrmSom = New FrmSommaire
+                FrmSom.Show()
                 ' The menu opens before this window is disposed.
                 Me.Dispose()
         End Select

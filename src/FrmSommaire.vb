@@ -12,7 +12,7 @@ Public Class FrmSommaire
         'Add any initialization after the InitializeComponent() call
     End Sub
 
-    Private Sub ImageButton1_Click() Handles ImgCmdReglement.Click
+    Private Sub ImgCmdReglement_Click() Handles ImgCmdReglement.Click
 
         Dim ObjTypeOpe As New FrmOpe
 
@@ -88,17 +88,17 @@ Public Class FrmSommaire
 
     Private Sub ImgCmdAide_Click() Handles ImgCmdAide.Click
 
-        Dim Test As Object
+        Dim Visionneuse As Object
 
         ' The help file must sit beside the executable; the shell opens it with its associated
         ' viewer.
-        Test = System.Diagnostics.Process.Start(Application.StartupPath & "\Mon Compte.chm")
+        Visionneuse = System.Diagnostics.Process.Start(Application.StartupPath & "\Mon Compte.chm")
         ' Only the process object is released; the viewer stays open.
-        Test?.Dispose()
+        Visionneuse?.Dispose()
 
     End Sub
 
-    Private Sub ImageButton1_Click_1() Handles ImageButton1.Click
+    Private Sub ImageButton1_Click() Handles ImageButton1.Click
 
         Dim ObjFrmTransfert As New FrmTransfert
 
