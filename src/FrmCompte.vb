@@ -26,10 +26,10 @@ Public Class FrmCompte
                 'on demande la validite de la modif avec traitement eventuel
                 Dim reponse As Integer
                 If DetrompeCpte.Creat = True Or DetrompeCpte.Modif = True Then
-                    ' Style 4 shows Yes/No, and 7 is the No answer. Only No moves to the record
-                    ' and clears both flags; Yes leaves the position and flags unchanged.
-                    reponse = MsgBox("Voulez vous sauver les modifs ?", 4)
-                    If reponse = 7 Then
+                    ' Only No moves to the record and clears both flags; Yes leaves the position
+                    ' and flags unchanged.
+                    reponse = MsgBox("Voulez vous sauver les modifs ?", MsgBoxStyle.YesNo)
+                    If reponse = MsgBoxResult.No Then
                         NumEnrgCompte = Precedente(NumEnrgCompte, Me)
                         DetrompeCpte.Creat = False
                         DetrompeCpte.Modif = False
@@ -42,8 +42,8 @@ Public Class FrmCompte
                 'on demande la validite de la modif avec traitement eventuel
                 Dim reponse As Integer
                 If DetrompeCpte.Creat = True Or DetrompeCpte.Modif = True Then
-                    reponse = MsgBox("Voulez vous sauver les modifs ?", 4)
-                    If reponse = 7 Then
+                    reponse = MsgBox("Voulez vous sauver les modifs ?", MsgBoxStyle.YesNo)
+                    If reponse = MsgBoxResult.No Then
                         NumEnrgCompte = Suivante(NumEnrgCompte, Me)
                         DetrompeCpte.Creat = False
                         DetrompeCpte.Modif = False
@@ -59,12 +59,12 @@ Public Class FrmCompte
                 ModifieCompte(Me)
 
             Case "Quitter"
-                Dim x As New FrmSommaire
+                Dim FrmSom As New FrmSommaire
                 ' The account data set is cleared and disposed before the summary form is shown
                 ' and this form is disposed.
                 DtsCompte.Clear()
                 DtsCompte.Dispose()
-                x.Show()
+                FrmSom.Show()
                 Me.Dispose()
         End Select
     End Sub
