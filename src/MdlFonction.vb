@@ -32,14 +32,14 @@ Module MdlFonction
     Public Const Enregistrement As Long = 1612281229076399
 
 
-    Private Declare Function DEVICETODESKTOP Lib "C:\Program Files\Microsoft ActiveSync\adofiltr.dll" (ByVal DeskopLocation As String, ByVal TableList As String, ByVal Sync As Boolean, ByVal Overwrite As Short, ByVal DeviceLocation As String) As Integer
+    Private Declare Function DEVICETODESKTOP Lib "C:\Program Files\Microsoft ActiveSync\adofiltr.dll" (ByVal DesktopLocation As String, ByVal TableList As String, ByVal Sync As Boolean, ByVal Overwrite As Short, ByVal DeviceLocation As String) As Integer
 
 
     ''' <summary>
     ''' Declared from the ActiveSync ADO filter library at a fixed install path. The call throws if
     ''' that file cannot be loaded, and the Catch below handles it.
     ''' </summary>
-    Private Declare Function DESKTOPTODEVICE Lib "C:\Program Files\Microsoft ActiveSync\adofiltr.dll" (ByVal DeskopLocation As String, ByVal TableList As String, ByVal Sync As Boolean, ByVal Overwrite As Short, ByVal DeviceLocation As String) As Integer
+    Private Declare Function DESKTOPTODEVICE Lib "C:\Program Files\Microsoft ActiveSync\adofiltr.dll" (ByVal DesktopLocation As String, ByVal TableList As String, ByVal Sync As Boolean, ByVal Overwrite As Short, ByVal DeviceLocation As String) As Integer
 
     ''' <summary>
     ''' BasePda copies the database to the device as a .cdb file, replacing the previous copy.
@@ -417,7 +417,7 @@ Module MdlFonction
     ''' </summary>
     Public Sub Ajout(ByVal Feuil As Form1)
         Dim DtpAjout As OleDbDataAdapter
-        Dim Cons As OleDbCommandBuilder = New OleDbCommandBuilder
+        Dim Cons As OleDbCommandBuilder
         Dim Rqt, Indice As String
         Dim Enrgt(6) As Object
         Try
@@ -426,12 +426,12 @@ Module MdlFonction
             Rqt = "SELECT * FROM Operation"
             DtpAjout = New OleDbDataAdapter(Rqt, Connection)
             DtpAjout.Fill(DtsOperation, "Operation")
-            Enrgt(1) = Feuil.TxtNomOpe.Text.ToString
+            Enrgt(1) = Feuil.TxtNomOpe.Text
             ' Numero_Compte in Operation receives the account title shown in the combo, not
             ' Numero_Compte from Compte. Every query below filters operations by that title.
-            Enrgt(2) = Feuil.CboCompte.Text.ToString
+            Enrgt(2) = Feuil.CboCompte.Text
             Enrgt(3) = Feuil.DtpDate.Text
-            Enrgt(5) = Feuil.CboMode.Text.ToString
+            Enrgt(5) = Feuil.CboMode.Text
 
             If Feuil.RdbCredit.Checked = True Then
                 ' An empty or non-numeric amount throws here and goes to the Catch. Update is
@@ -480,7 +480,7 @@ Module MdlFonction
     End Sub
     Public Sub Ajout(ByVal Feuil As Form1, ByVal NbFois As Integer)
         Dim DtpAjout As OleDbDataAdapter
-        Dim Cons As OleDbCommandBuilder = New OleDbCommandBuilder
+        Dim Cons As OleDbCommandBuilder
         Dim Rqt, Indice As String
         Dim Enrgt(6) As Object
         Dim Index As Integer
@@ -494,14 +494,14 @@ Module MdlFonction
             ' All occurrences are added to the table first and saved by a single Update. With
             ' NbFois of 0 nothing is added, but the form is still cleared.
             For Index = 0 To NbFois - 1
-                Enrgt(1) = Feuil.TxtNomOpe.Text.ToString
-                Enrgt(2) = Feuil.CboCompte.Text.ToString
+                Enrgt(1) = Feuil.TxtNomOpe.Text
+                Enrgt(2) = Feuil.CboCompte.Text
                 ' Occurrence 0 keeps the picked date and each later one moves forward by one
                 ' month. DateAdd clamps to month end, so starting on the 31st gives the 30th or
                 ' 28th/29th in shorter months.
                 DatCondit = DateAdd(DateInterval.Month, Index, Feuil.DtpDate.Value)
                 Enrgt(3) = DatCondit.ToShortDateString
-                Enrgt(5) = Feuil.CboMode.Text.ToString
+                Enrgt(5) = Feuil.CboMode.Text
 
                 If Feuil.RdbCredit.Checked = True Then
                     Enrgt(4) = CType(Feuil.TxtMtantOpe.Text, Double)
@@ -547,7 +547,7 @@ Module MdlFonction
     ''' </summary>
     Public Sub Ajout(ByVal Feuil As FrmTransfert)
         Dim DtpAjout As OleDbDataAdapter
-        Dim Cons As OleDbCommandBuilder = New OleDbCommandBuilder
+        Dim Cons As OleDbCommandBuilder
         Dim Rqt, Indice As String
         Dim Enrgt(6) As Object
         Try
@@ -584,7 +584,7 @@ Module MdlFonction
             Feuil.LblSoldeRec.Text = ""
             Feuil.LblSomme.Visible = False
             Feuil.TxtMontant.Visible = False
-            Feuil.TxtMontant.Text = CStr(0)
+            Feuil.TxtMontant.Text = "0"
 
             DtpAjout.Dispose()
             DtsOperation.Clear()
@@ -778,7 +778,7 @@ Module MdlFonction
             Solde = InputBox("Voulez vous rentrer un solde pour ce compte", "Compte")
             ' Both Cancel and an empty answer compare equal to Nothing, so either one stores an
             ' opening balance of 0.
-            If Solde = Nothing Then Solde = CType(0, String)
+            If Solde = Nothing Then Solde = "0"
             Connection.ConnectionString = "provider=microsoft.jet.oledb.4.0;data source=" & Chaine & ";"
             Connection.Open()
             Rqt = "SELECT  * FROM Operation"
@@ -1095,7 +1095,6 @@ Module MdlFonction
         Dim DtpSolde As OleDbDataAdapter
         Dim Indice As Integer
         Dim Somme As Double
-        Dim CmdSolde As OleDbCommand = New OleDbCommand
         Try
             Connection.ConnectionString = "provider=microsoft.jet.oledb.4.0;data source=" & Chaine & ";"
             Connection.Open()
@@ -1133,7 +1132,6 @@ Module MdlFonction
         Dim DtpSolde As OleDbDataAdapter
         Dim Indice As Integer
         Dim Somme As Double
-        Dim CmdSolde As OleDbCommand = New OleDbCommand
         Try
             If Deb = 1 Then
                 Connection.ConnectionString = "provider=microsoft.jet.oledb.4.0;data source=" & Chaine & ";"
@@ -1196,7 +1194,6 @@ Module MdlFonction
         Dim DtpSolde As OleDbDataAdapter
         Dim Indice As Integer
         Dim Somme As Double
-        Dim CmdSolde As OleDbCommand = New OleDbCommand
         Try
             Somme = 0
             Connection.ConnectionString = "provider=microsoft.jet.oledb.4.0;data source=" & Chaine & ";"

@@ -86,20 +86,13 @@ Namespace Global.System.Data.OleDb
 
         Private ReadOnly Base As SqliteCommandBuilder
 
-        Public Sub New()
-        End Sub
-
         Public Sub New(ByVal adapter As OleDbDataAdapter)
             Base = New SqliteCommandBuilder(adapter.Base)
         End Sub
 
         Public Sub Dispose() Implements IDisposable.Dispose
-            If Base IsNot Nothing Then Base.Dispose()
+            Base.Dispose()
         End Sub
-    End Class
-
-    ''' <summary>The program only constructs it.</summary>
-    Public Class OleDbCommand
     End Class
 
 End Namespace
